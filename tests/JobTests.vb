@@ -70,9 +70,9 @@ Public Class JobTests
                 ReadFile.PerformClick()
                 Assert.Equal({"bob,pw2,locked,extra", "bob", "pw2", "locked"}, Boxes())
             End Using
+        Finally
             ' Lets the form's X windows go, so that the other tests find only the program's own.
             Application.DoEvents()
-        Finally
             Directory.SetCurrentDirectory(Before)
         End Try
     End Sub
