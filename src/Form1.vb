@@ -10,9 +10,10 @@ Public Class Form1
         ' Peek returns -1 once every line has been read.
         If PassFile.Peek <> -1 Then
             txtFile.Text = PassFile.ReadLine
-            ' Lines need three or more comma fields; fewer throw at Words(1) or Words(2), and
+            ' The first three comma fields fill the boxes; missing fields stay empty, and
             ' extra fields are ignored.
             Words = txtFile.Text.Split(",")
+            ReDim Preserve Words(2)
             txtUser.Text = Words(0)
             txtPass.Text = Words(1)
             txtStatus.Text = Words(2)

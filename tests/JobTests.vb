@@ -57,7 +57,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ReadFileShowsTheNextLineAndItsFields()
-        WritePasswordFile("ann,pw1,active" & vbLf & "bob,pw2,locked,extra" & vbLf)
+        WritePasswordFile("ann,pw1,active" & vbLf & "bob,pw2,locked,extra" & vbLf & "cy,pw3" & vbLf)
         Dim Before As String = Directory.GetCurrentDirectory()
         Directory.SetCurrentDirectory(Folder)
         Try
@@ -69,6 +69,9 @@ Public Class JobTests
                 Assert.Equal({"ann,pw1,active", "ann", "pw1", "active"}, Boxes())
                 ReadFile.PerformClick()
                 Assert.Equal({"bob,pw2,locked,extra", "bob", "pw2", "locked"}, Boxes())
+                ' A line short of fields leaves the missing ones empty.
+                ReadFile.PerformClick()
+                Assert.Equal({"cy,pw3", "cy", "pw3", ""}, Boxes())
             End Using
         Finally
             ' Lets the form's X windows go, so that the other tests find only the program's own.
